@@ -130,4 +130,9 @@ Public Class メインメニュー
         Me.Close()
     End Sub
 
+    'Monoではcomponentsがトレイアイコンを破棄せず、終了時にその後始末で止まるので、閉じるときに破棄する
+    Private Sub メインメニュー_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        NotifyIcon1.Dispose()
+    End Sub
+
 End Class
