@@ -9,9 +9,10 @@ Public Class 基本情報
     '----------------------------------------------------------------------
     Shared Function ReadKihon() As String()
         If My.Computer.FileSystem.FileExists("Kihon.csv") = False Then Return Nothing
-        Dim sr1 As New System.IO.StreamReader("Kihon.csv", System.Text.Encoding.Default)
-        Dim strKihon As String = sr1.ReadLine()
-        sr1.Close()
+        Dim strKihon As String
+        Using sr1 As New System.IO.StreamReader("Kihon.csv", System.Text.Encoding.Default)
+            strKihon = sr1.ReadLine()
+        End Using
         If strKihon Is Nothing Then Return Nothing
         Return strKihon.Split(","c)
     End Function

@@ -20,6 +20,8 @@ Public Class FormTests
         Assert.False(menu.CheckKihon())
         Write("Kihon.csv", "花子,1990/04/01,158,50,,28,5,36.7" & vbCrLf)
         Assert.False(menu.CheckKihon())
+        Write("Kihon.csv", "花子,1990/04/01,158" & vbCrLf)
+        Assert.False(menu.CheckKihon())
         Write("Kihon.csv", Kihon & vbCrLf)
         Assert.True(menu.CheckKihon())
     End Sub
