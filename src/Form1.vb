@@ -53,24 +53,24 @@ Public Class メインメニュー
             ' The relative path resolves against the current working directory, and the file is
             ' read in the system ANSI code page, so it must be written with the same encoding.
             Using sr1 As New System.IO.StreamReader("Kihon.csv", System.Text.Encoding.Default)
-            'ファイルの先頭行を読み込んで処理
-            If sr1.Peek() >= 0 Then
-                strKihon = sr1.ReadLine()
-                Dim line As String()
-                line = strKihon.Split(cs)
-                ' Only the first line is checked, and fields 0 to 7 must all be non-empty; any
-                ' fields after the eighth are ignored.
-                If line.Length < 8 OrElse (line(0).ToString = "" Or line(1).ToString = "" Or line(2).ToString = "" Or line(3).ToString = "" Or _
-                    line(4).ToString = "" Or line(5).ToString = "" Or line(6).ToString = "" Or line(7).ToString = "") Then
-                    checkFlg = False
+                'ファイルの先頭行を読み込んで処理
+                If sr1.Peek() >= 0 Then
+                    strKihon = sr1.ReadLine()
+                    Dim line As String()
+                    line = strKihon.Split(cs)
+                    ' Only the first line is checked, and fields 0 to 7 must all be non-empty; any
+                    ' fields after the eighth are ignored.
+                    If line.Length < 8 OrElse (line(0).ToString = "" Or line(1).ToString = "" Or line(2).ToString = "" Or line(3).ToString = "" Or _
+                        line(4).ToString = "" Or line(5).ToString = "" Or line(6).ToString = "" Or line(7).ToString = "") Then
+                        checkFlg = False
+                    Else
+                        checkFlg = True
+                    End If
                 Else
-                    checkFlg = True
+                    ' An empty file counts as incomplete, the same as a missing one.
+                    checkFlg = False
                 End If
-            Else
-                ' An empty file counts as incomplete, the same as a missing one.
-                checkFlg = False
-            End If
-            '読み込み終了後、閉じる
+                '読み込み終了後、閉じる
             End Using
         Else
             checkFlg = False
