@@ -38,14 +38,8 @@ Public Class メインメニュー
     '基本情報入力の入力チェック
     '----------------------------------------------------------------------
     Function CheckKihon() As Boolean
-        Dim C As String       'Kihon.csvの区切り文字：コンマ
-        Dim cs() As Char     '区切り文字の文字列をCharの配列に変換
         Dim strKihon As String          'Kihon.csvを入れる変数
 
-        C = ","
-        ' The split is on a plain comma with no quote handling, so a value that itself contains a
-        ' comma shifts every later field.
-        cs = C.ToCharArray
         Dim checkFlg As Boolean = True
 
         'Kihon.csvのチェック
@@ -56,12 +50,14 @@ Public Class メインメニュー
                 'ファイルの先頭行を読み込んで処理
                 If sr1.Peek() >= 0 Then
                     strKihon = sr1.ReadLine()
-                    Dim line As String()
-                    line = strKihon.Split(cs)
+                    'Kihon.csvの区切り文字：コンマ
+                    ' The split is on a plain comma with no quote handling, so a value that itself contains a
+                    ' comma shifts every later field.
+                    Dim line As String() = strKihon.Split(","c)
                     ' Only the first line is checked, and fields 0 to 7 must all be non-empty; any
                     ' fields after the eighth are ignored.
-                    If line.Length < 8 OrElse (line(0).ToString = "" Or line(1).ToString = "" Or line(2).ToString = "" Or line(3).ToString = "" Or _
-                        line(4).ToString = "" Or line(5).ToString = "" Or line(6).ToString = "" Or line(7).ToString = "") Then
+                    If line.Length < 8 OrElse (line(0) = "" Or line(1) = "" Or line(2) = "" Or line(3) = "" Or _
+                        line(4) = "" Or line(5) = "" Or line(6) = "" Or line(7) = "") Then
                         checkFlg = False
                     Else
                         checkFlg = True
