@@ -40,8 +40,8 @@ Partial Class メインメニュー
         Me.LLkensa = New System.Windows.Forms.LinkLabel
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.TSM1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.TSM2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.TSMバージョン情報 = New System.Windows.Forms.ToolStripMenuItem
+        Me.TSM閉じる = New System.Windows.Forms.ToolStripMenuItem
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -189,21 +189,21 @@ Partial Class メインメニュー
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSM1, Me.TSM2})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSMバージョン情報, Me.TSM閉じる})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(161, 48)
         '
-        'TSM1
+        'TSMバージョン情報
         '
-        Me.TSM1.Name = "TSM1"
-        Me.TSM1.Size = New System.Drawing.Size(160, 22)
-        Me.TSM1.Text = "バージョン情報"
+        Me.TSMバージョン情報.Name = "TSMバージョン情報"
+        Me.TSMバージョン情報.Size = New System.Drawing.Size(160, 22)
+        Me.TSMバージョン情報.Text = "バージョン情報"
         '
-        'TSM2
+        'TSM閉じる
         '
-        Me.TSM2.Name = "TSM2"
-        Me.TSM2.Size = New System.Drawing.Size(160, 22)
-        Me.TSM2.Text = "閉じる"
+        Me.TSM閉じる.Name = "TSM閉じる"
+        Me.TSM閉じる.Size = New System.Drawing.Size(160, 22)
+        Me.TSM閉じる.Text = "閉じる"
         '
         'メインメニュー
         '
@@ -252,7 +252,7 @@ Partial Class メインメニュー
     Friend WithEvents LLkensa As System.Windows.Forms.LinkLabel
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents TSM2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TSM1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSM閉じる As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMバージョン情報 As System.Windows.Forms.ToolStripMenuItem
 
 End Class

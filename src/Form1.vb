@@ -117,12 +117,12 @@ Public Class メインメニュー
     '------------------------------------------------
     'バージョン情報
     '-----------------------------------------------
-    Private Sub TSM1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSM1.Click
+    Private Sub TSMバージョン情報_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMバージョン情報.Click
         AboutBox1.Show()
     End Sub
 
     'メニュー終了
-    Private Sub TSM2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSM2.Click
+    Private Sub TSM閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSM閉じる.Click
         Me.Close()
     End Sub
 
